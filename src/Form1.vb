@@ -3,11 +3,11 @@ Imports System.Diagnostics
 Public Class Form1
 
     ' files
-    Dim ALLServer As String = "LB\startAi.cmd"
     ''' <summary>
     ''' These paths are joined to mainPath, so renaming a script under LB needs the matching change
     ''' here.
     ''' </summary>
+    Dim ALLServer As String = "LB\startAi.cmd"
     Dim DevServer As String = "LB\startDev.cmd"
     Dim starterServer As String = "LB\aiStarter.cmd"
     Dim startInvent As String = "LB\startInvent.cmd"
@@ -20,7 +20,7 @@ Public Class Form1
     ''' "C:\Apps\" &amp; "LB\startAi.cmd" gives "C:\Apps\LB\startAi.cmd".
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyClass.Load
-        'Get current working directory
+        'Get the executable's folder
         mainPath = AppDomain.CurrentDomain.BaseDirectory
     End Sub
 
